@@ -81,8 +81,18 @@ Public Class Form1
 #End Region
 
 #Region "InstaHTML_MenuEdit"
-    Private Sub UndoToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles UndoToolStripMenuItem.Click
+    ' The text as it stood before the last Undo, for Redo; Nothing when there is nothing to redo.
+    Private redoText As String
+
+    ' Every Undo comes here, so that Redo can bring back what it took away.
+    Private Sub UndoEdit()
+        Dim undone As String = TextBox1.Text
         TextBox1.Undo()
+        redoText = undone
+    End Sub
+
+    Private Sub UndoToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles UndoToolStripMenuItem.Click
+        UndoEdit()
     End Sub
 
     Private Sub RedoToolStripMenuItem_Click(sender As Object, e As EventArgs)
@@ -145,11 +155,11 @@ Public Class Form1
 
 #Region "InstaHTML_Context"
     Private Sub UndoToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles UndoToolStripMenuItem1.Click
-        TextBox1.Undo()
+        UndoEdit()
     End Sub
 
     Private Sub RedoToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles RedoToolStripMenuItem1.Click
-
+        If redoText IsNot Nothing Then TextBox1.Text = redoText
     End Sub
 
     Private Sub CutToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles CutToolStripMenuItem1.Click
@@ -179,12 +189,13 @@ Public Class Form1
 #End Region
 
     Private Sub TextBox1_TextChanged(sender As Object, e As EventArgs) Handles TextBox1.TextChanged
+        ' A new edit leaves nothing to redo; UndoEdit sets it again after its own change.
+        redoText = Nothing
         ' Runs on every keystroke. The whole page is reloaded into the browser each time, so any
         ' scripts in it run again on each change.
         WebBrowser1.DocumentText = TextBox1.Text
-        ' This counts characters, not words, and line breaks are included. For example, "a" CR LF
-        ' "b" gives 4.
-        ToolStripStatusLabel1.Text = "Words : " & Linq.Enumerable.Count(TextBox1.Text)
+        ' Words are separated by white space, line breaks included: "a" CR LF "b" gives 2.
+        ToolStripStatusLabel1.Text = "Words : " & TextBox1.Text.Split(New Char() {}, StringSplitOptions.RemoveEmptyEntries).Length
         ' Lines gives 0 for empty text. A trailing line break adds one more empty line, so "a" CR
         ' LF counts as 2.
         ToolStripStatusLabel3.Text = "Lines : " & Linq.Enumerable.Count(TextBox1.Lines)
@@ -245,6 +256,8 @@ Public Class Form1
     End Sub
 
     Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        ' Mono gives every TextBox a context menu of its own, which hides ContextMenuStrip1.
+        TextBox1.ContextMenu = Nothing
         InstaHTML_Update.CheckForUpdates()
     End Sub
 
@@ -327,7 +340,7 @@ Public Class Form1
     End Sub
 
     Private Sub ToolStripButton7_Click(sender As Object, e As EventArgs) Handles ToolStripButton7.Click
-        TextBox1.Undo()
+        UndoEdit()
     End Sub
 
     Private Sub ToolStripButton8_Click(sender As Object, e As EventArgs) Handles ToolStripButton8.Click

@@ -3,6 +3,14 @@
 
 Module TestHelpers
 
+    ' Opens a fresh main window as the compiler-made Sub Main does: Application.Run(My.Forms.Form1).
+    Function ShowMain() As Global.InstaHTML.Form1
+        Global.InstaHTML.My.MyProject.Forms.Form1 = Nothing
+        Dim form = Global.InstaHTML.My.MyProject.Forms.Form1
+        form.Show()
+        Return form
+    End Function
+
     ' Answers every request on the tests' UpdateUrl (App.config) with body, until disposed.
     Function ServeVersion(body As String) As Net.HttpListener
         Dim listener As New Net.HttpListener
@@ -23,14 +31,28 @@ Module TestHelpers
         Return listener
     End Function
 
-    ' Runs answer from the message loop once the modal dialog that the next click opens is up.
-    Sub AnswerLater(answer As Action)
+    ' Runs answer on the modal dialog that the next click opens, from its message loop.
+    Sub AnswerDialog(answer As Action(Of Form))
         Dim timer As New Timer With {.Interval = 500}
         AddHandler timer.Tick,
             Sub()
-                timer.Stop()
-                answer()
+                timer.Dispose()
+                Dim dialog = Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(f) f.Modal)
+                If dialog IsNot Nothing Then answer(dialog)
             End Sub
         timer.Start()
+    End Sub
+
+    Sub Press(dialog As Form, button As String)
+        dialog.Controls.OfType(Of Button)().First(Function(b) b.Text = button).PerformClick()
+    End Sub
+
+    ' Types path as the file name into the next file dialog, then presses button.
+    Sub AnswerFileDialog(path As String, button As String)
+        AnswerDialog(
+            Sub(dialog)
+                dialog.Controls.OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = path
+                Press(dialog, button)
+            End Sub)
     End Sub
 End Module

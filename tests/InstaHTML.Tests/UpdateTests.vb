@@ -23,8 +23,7 @@ Public Class UpdateTests
 
     <Fact>
     Public Sub WithTheServerDownTheEditorOpensAndTheLinkSaysTheCheckFailed()
-        Dim form = Global.InstaHTML.My.MyProject.Forms.Form1
-        form.Show()
+        Dim form = ShowMain()
         Dim update = Global.InstaHTML.My.MyProject.Forms.InstaHTML_Update
         Assert.True(form.Visible)
         Assert.False(update.Visible)
