@@ -1,0 +1,65 @@
+' Needs the stand-in printer: stubs/pdf-printer.sh, which prints to PDFs in ~/PDF.
+Public Class PrintTests
+
+    Private ReadOnly pdfFolder As String = Path.Combine(Environment.GetEnvironmentVariable("HOME"), "PDF")
+
+    <Fact>
+    Public Sub PrintGivesAPageWithTheEditorsText()
+        Dim form = ShowMain()
+        form.TextBox1.Text = "<p>print me</p>"
+        Directory.CreateDirectory(pdfFolder)
+        For Each item In New ToolStripItem() {form.PrintToolStripMenuItem, form.PrintToolStripMenuItem1, form.ToolStripButton5}
+            Dim before = Directory.GetFiles(pdfFolder)
+            item.PerformClick()
+            Assert.Equal("<p>print me</p>", NextPdfText(before))
+        Next
+        form.Close()
+    End Sub
+
+    <Fact>
+    Public Sub PrintPreviewShowsThePageOrSaysThereIsNothingToPrint()
+        Dim form = ShowMain()
+        Dim pagesDrawn = 0
+        AddHandler form.PrintDocument1.PrintPage, Sub() pagesDrawn += 1
+        For Each item In New ToolStripItem() {form.PrintPreviewToolStripMenuItem, form.PrintPreviewToolStripMenuItem1, form.ToolStripButton6}
+            Dim shown As Form = Nothing
+            form.TextBox1.Text = "<p>print me</p>"
+            pagesDrawn = 0
+            AnswerDialog(
+                Sub(dialog)
+                    shown = dialog
+                    dialog.Close()
+                End Sub)
+            item.PerformClick()
+            Assert.Same(form.PrintPreviewDialog1, shown)
+            Assert.Equal(1, pagesDrawn)
+
+            Dim message As String = Nothing
+            form.TextBox1.Text = ""
+            AnswerDialog(
+                Sub(dialog)
+                    ' Mono's message box keeps its text in this field.
+                    message = dialog.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(dialog)
+                    Press(dialog, "OK")
+                End Sub)
+            item.PerformClick()
+            Assert.Equal("There's nothing to Print", message)
+        Next
+        form.Close()
+    End Sub
+
+    ' Waits for the printer to write a PDF that is not among before, and gives its text.
+    Private Function NextPdfText(before As String()) As String
+        For tries = 1 To 100
+            Threading.Thread.Sleep(200)
+            Dim pdf = Directory.GetFiles(pdfFolder).Except(before).FirstOrDefault()
+            If pdf IsNot Nothing Then
+                Dim pdftotext = Process.Start(New ProcessStartInfo("pdftotext", """" & pdf & """ -") With {.UseShellExecute = False, .RedirectStandardOutput = True})
+                Dim text = pdftotext.StandardOutput.ReadToEnd().Trim()
+                pdftotext.WaitForExit()
+                If text <> "" Then Return text
+            End If
+        Next
+        Return Nothing
+    End Function
+End Class
