@@ -3,6 +3,11 @@ Public Class PrintTests
 
     Private ReadOnly pdfFolder As String = Path.Combine(Environment.GetEnvironmentVariable("HOME"), "PDF")
 
+    ' Without a printer the preview waits forever; fail at once instead.
+    Public Sub New()
+        Assert.True(New Drawing.Printing.PrinterSettings().IsValid, "No default printer: run stubs/pdf-printer.sh first.")
+    End Sub
+
     <Fact>
     Public Sub PrintGivesAPageWithTheEditorsText()
         Dim form = ShowMain()
