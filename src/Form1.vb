@@ -44,14 +44,16 @@ Public Class Form1
         dialog.ShowDialog(Me)
 
         Try
-            Dim writer As StreamWriter
             ' CreateText overwrites an existing file and writes UTF-8. An empty FileName from a
-            ' cancelled dialog throws, and nothing is written.
-            writer = File.CreateText(dialog.FileName)
-            writer.Write(TextBox1.Text)
-            writer.Flush()
-            writer.Close()
+            ' cancelled dialog throws, and nothing is written. Using closes the file even when a
+            ' write fails.
+            Using writer As StreamWriter = File.CreateText(dialog.FileName)
+                writer.Write(TextBox1.Text)
+                writer.Flush()
+                writer.Close()
+            End Using
         Catch ex As Exception
+            If dialog.FileName <> "" Then MsgBox("The file was not saved: " & ex.Message, MsgBoxStyle.Critical)
         End Try
     End Sub
 
@@ -65,12 +67,13 @@ Public Class Form1
         dialog.ShowDialog(Me)
 
         Try
-            Dim writer As StreamWriter
-            writer = File.CreateText(dialog.FileName)
-            writer.Write(TextBox1.Text)
-            writer.Flush()
-            writer.Close()
+            Using writer As StreamWriter = File.CreateText(dialog.FileName)
+                writer.Write(TextBox1.Text)
+                writer.Flush()
+                writer.Close()
+            End Using
         Catch ex As Exception
+            If dialog.FileName <> "" Then MsgBox("The file was not saved: " & ex.Message, MsgBoxStyle.Critical)
         End Try
     End Sub
 
@@ -298,12 +301,13 @@ Public Class Form1
         dialog.ShowDialog(Me)
 
         Try
-            Dim writer As StreamWriter
-            writer = File.CreateText(dialog.FileName)
-            writer.Write(TextBox1.Text)
-            writer.Flush()
-            writer.Close()
+            Using writer As StreamWriter = File.CreateText(dialog.FileName)
+                writer.Write(TextBox1.Text)
+                writer.Flush()
+                writer.Close()
+            End Using
         Catch ex As Exception
+            If dialog.FileName <> "" Then MsgBox("The file was not saved: " & ex.Message, MsgBoxStyle.Critical)
         End Try
     End Sub
 
@@ -318,12 +322,13 @@ Public Class Form1
         dialog.ShowDialog(Me)
 
         Try
-            Dim writer As StreamWriter
-            writer = File.CreateText(dialog.FileName)
-            writer.Write(TextBox1.Text)
-            writer.Flush()
-            writer.Close()
+            Using writer As StreamWriter = File.CreateText(dialog.FileName)
+                writer.Write(TextBox1.Text)
+                writer.Flush()
+                writer.Close()
+            End Using
         Catch ex As Exception
+            If dialog.FileName <> "" Then MsgBox("The file was not saved: " & ex.Message, MsgBoxStyle.Critical)
         End Try
     End Sub
 

@@ -52,6 +52,22 @@ Public Class EditorTests
             AnswerFileDialog(path, "Save")
             item.PerformClick()
             Assert.Equal("<p>saved</p>", File.ReadAllText(path))
+
+            ' A locked file: after Mono's overwrite question the user is told it was not saved.
+            Dim message As String = Nothing
+            Using File.Open(path, FileMode.Open, FileAccess.Read, FileShare.None)
+                AnswerFileDialog(path, "Save",
+                    Sub(overwrite)
+                        AnswerDialog(
+                            Sub(box)
+                                message = MessageText(box)
+                                Press(box, "OK")
+                            End Sub)
+                        Press(overwrite, "OK")
+                    End Sub)
+                item.PerformClick()
+            End Using
+            Assert.StartsWith("The file was not saved: ", message)
         Next
         form.Close()
     End Sub

@@ -43,8 +43,7 @@ Public Class PrintTests
             form.TextBox1.Text = ""
             AnswerDialog(
                 Sub(dialog)
-                    ' Mono's message box keeps its text in this field.
-                    message = dialog.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(dialog)
+                    message = MessageText(dialog)
                     Press(dialog, "OK")
                 End Sub)
             item.PerformClick()

@@ -47,12 +47,19 @@ Module TestHelpers
         dialog.Controls.OfType(Of Button)().First(Function(b) b.Text = button).PerformClick()
     End Sub
 
-    ' Types path as the file name into the next file dialog, then presses button.
-    Sub AnswerFileDialog(path As String, button As String)
+    ' Types path as the file name into the next file dialog, then presses button; answers the
+    ' dialog that this opens with thenAnswer, if given.
+    Sub AnswerFileDialog(path As String, button As String, Optional thenAnswer As Action(Of Form) = Nothing)
         AnswerDialog(
             Sub(dialog)
                 dialog.Controls.OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = path
+                If thenAnswer IsNot Nothing Then AnswerDialog(thenAnswer)
                 Press(dialog, button)
             End Sub)
     End Sub
+
+    ' Mono's message box keeps its text in this field.
+    Function MessageText(box As Form) As String
+        Return box.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(box)
+    End Function
 End Module
