@@ -224,12 +224,26 @@ Public Class Form1
         End If
     End Sub
 
+    ' The first line of the text that the next page prints; back to 0 after the last page.
+    Private printedLines As Integer
+
     Private Sub PrintDocument1_PrintPage(sender As Object, e As Drawing.Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage
-        Dim printfont As New Font("Arial", 16, FontStyle.Regular)
-        ' The whole text is drawn in one call at 100,100 in 16 pt Arial, whatever font the editor
-        ' shows. HasMorePages is never set, so output is always one page and text past its edge is
-        ' not drawn.
-        e.Graphics.DrawString(TextBox1.Text, printfont, Brushes.Black, 100, 100)
+        ' The text is drawn 1 inch in from the top left in 16 pt Arial, whatever font the editor
+        ' shows. Each page takes the lines that fit above its bottom margin; the rest go on to the
+        ' next page. Positions are in points (1/72 inch): Mono places text drawn in the printer's
+        ' own unit, 1/100 inch, as if it were points, so lines would fall off the page.
+        Using printfont As New Font("Arial", 16, FontStyle.Regular)
+            e.Graphics.PageUnit = GraphicsUnit.Point
+            Dim lines As String() = TextBox1.Lines
+            Dim y As Single = 72
+            Do While printedLines < lines.Length AndAlso y + printfont.GetHeight(e.Graphics) <= e.MarginBounds.Bottom * 0.72
+                e.Graphics.DrawString(lines(printedLines), printfont, Brushes.Black, 72, y)
+                y += printfont.GetHeight(e.Graphics)
+                printedLines += 1
+            Loop
+            e.HasMorePages = printedLines < lines.Length
+        End Using
+        If Not e.HasMorePages Then printedLines = 0
     End Sub
     Private Sub PrintPreviewToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles PrintPreviewToolStripMenuItem.Click
         If TextBox1.Text = "" Then

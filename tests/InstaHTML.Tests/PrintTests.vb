@@ -11,8 +11,16 @@ Public Class PrintTests
     <Fact>
     Public Sub PrintGivesAPageWithTheEditorsText()
         Dim form = ShowMain()
-        form.TextBox1.Text = "<p>print me</p>"
         Directory.CreateDirectory(pdfFolder)
+        ' A text longer than a page goes on over more pages, with no line lost between them.
+        Dim lines = Enumerable.Range(1, 120).Select(Function(i) "line " & i)
+        form.TextBox1.Text = String.Join(vbCrLf, lines)
+        Dim beforeLong = Directory.GetFiles(pdfFolder)
+        form.PrintToolStripMenuItem.PerformClick()
+        Assert.Equal(String.Join(" ", lines), String.Join(" ", NextPdfText(beforeLong).Split(New Char() {}, StringSplitOptions.RemoveEmptyEntries)))
+
+        ' Each new print starts again from the top.
+        form.TextBox1.Text = "<p>print me</p>"
         For Each item In New ToolStripItem() {form.PrintToolStripMenuItem, form.PrintToolStripMenuItem1, form.ToolStripButton5}
             Dim before = Directory.GetFiles(pdfFolder)
             item.PerformClick()
