@@ -153,7 +153,7 @@ Public Class Form1
 
     Private Sub RichTextBox1_TextChanged(sender As Object, e As EventArgs)
         WebBrowser1.DocumentText = TextBox1.Text
-        ToolStripStatusLabel1.Text = "Words : " & Linq.Enumerable.Count(TextBox1.Text.ToString())
+        ToolStripStatusLabel1.Text = "Words : " & TextBox1.Text.Length
     End Sub
 
 #Region "InstaHTML_Context"
@@ -201,7 +201,7 @@ Public Class Form1
         ToolStripStatusLabel1.Text = "Words : " & TextBox1.Text.Split(New Char() {}, StringSplitOptions.RemoveEmptyEntries).Length
         ' Lines gives 0 for empty text. A trailing line break adds one more empty line, so "a" CR
         ' LF counts as 2.
-        ToolStripStatusLabel3.Text = "Lines : " & Linq.Enumerable.Count(TextBox1.Lines)
+        ToolStripStatusLabel3.Text = "Lines : " & TextBox1.Lines.Length
     End Sub
 
     Private Sub TextBox1_KeyDown(sender As Object, e As KeyEventArgs) Handles TextBox1.KeyDown
